@@ -1,0 +1,109 @@
+Imports Microsoft.VisualBasic.Compatibility
+
+Friend Module MyMidi
+        Public MidiName As String
+        Public NoMidiMode As Boolean = False
+
+        Declare Function mciSendString Lib "winmm" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal uReturnLength As Integer, ByVal hwndCallback As Integer) As Integer
+        Declare Function mciGetErrorString Lib "winmm" Alias "mciGetErrorStringA" (ByVal dwError As Integer, ByVal lpstrBuffer As String, ByVal wLength As Integer) As Integer
+
+    Public Function GetMidiLocate() As Integer
+        Dim Dte As New VB6.FixedLengthString(512)
+        Dim strComannd As String
+        Dim BufferLength As Integer
+        Dim returnLength As Integer
+        Dim Scratch As Integer
+        BufferLength = 512
+        returnLength = 0
+        strComannd = "Status Midi position"
+        ' The fourth argument is the callback window handle; returnLength is 0 here, so no window
+        ' is notified.
+        Scratch = mciSendString(strComannd, Dte.Value, BufferLength, returnLength)
+        ' Val gives 0 when the reply is empty or not numeric.
+        GetMidiLocate = Val(Dte.Value)
+    End Function
+
+    Public Function GetMidiMode()
+        Dim Dte As New VB6.FixedLengthString(512)
+        Dim strComannd As String
+        Dim BufferLength As Integer
+        Dim returnLength As Integer
+        Dim Scratch As Integer
+        BufferLength = 512
+        returnLength = 0
+        strComannd = "Status Midi mode"
+        Scratch = mciSendString(strComannd, Dte.Value, BufferLength, returnLength)
+        ' True only when the MCI mode reply starts with P, ignoring case.
+        If UCase(Microsoft.VisualBasic.Left(Dte.Value, 1)) = "P" Then
+            Return True
+        Else
+            Return False
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Restarts MidiName from the current folder whenever GetMidiMode reports False, so repeated
+    ''' calls give looping.
+    ''' </summary>
+    Public Sub PlayLoopMidi()
+        If NoMidiMode Then Exit Sub
+        If (Not GetMidiMode()) Then
+            PlayMidi(MidiName)
+        End If
+    End Sub
+
+    Public Sub Stopmidi()
+        Dim Scratch As Integer
+        Dim Dte As New VB6.FixedLengthString(1)
+        Dim buf As New VB6.FixedLengthString(1024)
+        Dim BufferLength As Integer
+        Dim returnLength As Integer
+        BufferLength = 1
+        returnLength = 0
+        ' Also called before every open, when nothing may be open yet; the result is not checked.
+        Scratch = mciSendString("close Midi", Dte.Value, BufferLength, returnLength)
+        Scratch = mciGetErrorString(Scratch, buf.Value, 1024)
+    End Sub
+
+    Public Sub PlayMidiPath(ByRef MF As String)
+        Dim myAlias As String
+        Dim Scratch As Integer
+        Dim be As New VB6.FixedLengthString(1024)
+        Dim Dte As New VB6.FixedLengthString(512)
+        If NoMidiMode Then Exit Sub
+        Dim BufferLength As Integer
+        Dim returnLength As Integer
+        BufferLength = 512
+        returnLength = 0
+        myAlias = """" + MF + """"
+        Call Stopmidi()
+        Scratch = mciSendString("open " + myAlias + " type sequencer alias Midi", Dte.Value, BufferLength, returnLength)
+        Scratch = mciGetErrorString(Scratch, be.Value, 1024)
+        Scratch = mciSendString("play Midi", Dte.Value, BufferLength, returnLength)
+        Scratch = mciGetErrorString(Scratch, be.Value, 1024)
+    End Sub
+    Public Sub PlayMidi(ByRef MF As String)
+        Dim myAlias As String
+        Dim Scratch As Integer
+        Dim be As New VB6.FixedLengthString(1024)
+        Dim Dte As New VB6.FixedLengthString(512)
+        If NoMidiMode Then Exit Sub
+        Dim BufferLength As Integer
+        Dim returnLength As Integer
+        BufferLength = 512
+        returnLength = 0
+        ' The file is looked up in the current folder at call time; the quotes keep paths with
+        ' spaces as one argument.
+        myAlias = """" + CurDir() + "\" + MF + """"
+        ' Closes any open "Midi" alias first, so the open below can reuse that alias name.
+        Call Stopmidi()
+        Scratch = mciSendString("open " + myAlias + " type sequencer alias Midi", Dte.Value, BufferLength, returnLength)
+        Scratch = mciGetErrorString(Scratch, be.Value, 1024)
+        Scratch = mciSendString("play Midi", Dte.Value, BufferLength, returnLength)
+        Scratch = mciGetErrorString(Scratch, be.Value, 1024)
+    End Sub
+        Public Sub StopMidi2()
+        Stopmidi()
+    End Sub
+
+End Module
