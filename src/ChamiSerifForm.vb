@@ -1,0 +1,3 @@
+Public Class ChamiSerifForm
+
+End Class
