@@ -8,18 +8,21 @@ Public Class GameTests
     Public Sub AttackButtonsAddTheAttackingHandToChamisTargetAndWrapAboveFive()
         NewGame(1, 1, 2, 4)
         Dim form = Forms.ChamiForm
-        Dim attack = Sub(button As Button, left As Short, right As Short)
-                         PhaseChange = False
-                         Click(button)
-                         Assert.Equal(New Short() {left, right, 0}, ChamiHand)
-                         Assert.True(PhaseChange)
-                     End Sub
+        Dim attack = Sub(button As Button, left As Short, right As Short) ClickEndsTurnWith(button, ChamiHand, left, right)
         attack(form.btnAttackLL, 3, 1)
         attack(form.btnAttackRR, 3, 5)
         attack(form.btnAttackLR, 3, 2)
         attack(form.btnAttackRL, 2, 2)
         Assert.Same(form.LH2.Image, form.ChamiLH.Image)
         Assert.Same(form.RH2.Image, form.ChamiRH.Image)
+    End Sub
+
+    ' Clicks the button and checks that it ended the player's turn with these hands.
+    Private Sub ClickEndsTurnWith(ByVal button As Button, ByVal hands As Short(), ByVal left As Short, ByVal right As Short)
+        PhaseChange = False
+        Click(button)
+        Assert.Equal(New Short() {left, right, 0}, hands)
+        Assert.True(PhaseChange)
     End Sub
 
     <Fact>
@@ -36,12 +39,7 @@ Public Class GameTests
     Public Sub MoveButtonsMoveFingersBetweenThePlayersHandsAndWrapAboveFive()
         NewGame(1, 1, 1, 3)
         Dim form = Forms.myForm
-        Dim move = Sub(button As Button, left As Short, right As Short)
-                       PhaseChange = False
-                       Click(button)
-                       Assert.Equal(New Short() {left, right, 0}, MyHand)
-                       Assert.True(PhaseChange)
-                   End Sub
+        Dim move = Sub(button As Button, left As Short, right As Short) ClickEndsTurnWith(button, MyHand, left, right)
         move(form.btnMove1, 2, 2)
         move(form.btnMove3, 1, 3)
         move(form.BtnMove2, 3, 1)
