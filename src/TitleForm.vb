@@ -16,8 +16,8 @@ Public Class TitleForm
     End Sub
 
     Private Sub TitleForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Any close but the start button's, quit's and the window's own among them, ends the
-        ' program in ChamiForm_Load.
+        ' Any close but start's, by quit or by the window's own button, ends the program in
+        ' ChamiForm_Load.
         If DialogResult <> System.Windows.Forms.DialogResult.OK Then
             Gaming = True
         End If

@@ -8,11 +8,10 @@ Public Class GameTests
     Public Sub AttackButtonsAddTheAttackingHandToChamisTargetAndWrapAboveFive()
         NewGame(1, 1, 2, 4)
         Dim form = Forms.ChamiForm
-        Dim attack = Sub(button As Button, left As Short, right As Short) ClickEndsTurnWith(button, ChamiHand, left, right)
-        attack(form.btnAttackLL, 3, 1)
-        attack(form.btnAttackRR, 3, 5)
-        attack(form.btnAttackLR, 3, 2)
-        attack(form.btnAttackRL, 2, 2)
+        ClickEndsTurnWith(form.btnAttackLL, ChamiHand, 3, 1)
+        ClickEndsTurnWith(form.btnAttackRR, ChamiHand, 3, 5)
+        ClickEndsTurnWith(form.btnAttackLR, ChamiHand, 3, 2)
+        ClickEndsTurnWith(form.btnAttackRL, ChamiHand, 2, 2)
         Assert.Same(form.LH2.Image, form.ChamiLH.Image)
         Assert.Same(form.RH2.Image, form.ChamiRH.Image)
     End Sub
@@ -39,13 +38,12 @@ Public Class GameTests
     Public Sub MoveButtonsMoveFingersBetweenThePlayersHandsAndWrapAboveFive()
         NewGame(1, 1, 1, 3)
         Dim form = Forms.myForm
-        Dim move = Sub(button As Button, left As Short, right As Short) ClickEndsTurnWith(button, MyHand, left, right)
-        move(form.btnMove1, 2, 2)
-        move(form.btnMove3, 1, 3)
-        move(form.BtnMove2, 3, 1)
-        move(form.BtnMove4, 1, 3)
+        ClickEndsTurnWith(form.btnMove1, MyHand, 2, 2)
+        ClickEndsTurnWith(form.btnMove3, MyHand, 1, 3)
+        ClickEndsTurnWith(form.BtnMove2, MyHand, 3, 1)
+        ClickEndsTurnWith(form.BtnMove4, MyHand, 1, 3)
         MyHand(0) = 4
-        move(form.BtnMove2, 1, 1)
+        ClickEndsTurnWith(form.BtnMove2, MyHand, 1, 1)
         Assert.Same(Forms.ChamiForm.LH1.Image, form.myL.Image)
         Assert.Same(Forms.ChamiForm.RH1.Image, form.myR.Image)
     End Sub
