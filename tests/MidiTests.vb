@@ -1,6 +1,8 @@
 Public Class MidiTests
 
+    ' A game test before may leave chami.mid playing.
     Public Sub New()
+        Stopmidi()
         ChDir(AppDomain.CurrentDomain.BaseDirectory)
         MidiName = "chami.mid"
     End Sub
