@@ -95,6 +95,15 @@ Module MMChami
                     Do While PhaseChange = False
                         My.Application.DoEvents()
                     Loop
+                    ' The player has moved: FingerMoveBtnSet turns the buttons on again next turn.
+                    myForm.btnMove1.Enabled = False
+                    myForm.BtnMove2.Enabled = False
+                    myForm.btnMove3.Enabled = False
+                    myForm.BtnMove4.Enabled = False
+                    ChamiForm.btnAttackLL.Enabled = False
+                    ChamiForm.btnAttackLR.Enabled = False
+                    ChamiForm.btnAttackRR.Enabled = False
+                    ChamiForm.btnAttackRL.Enabled = False
                     '  5の手があいてたら減らす
                     Dim I As Short
                     For I = 0 To 1

@@ -28,6 +28,8 @@ Public Class GameTests
     Public Sub ChamisHandBroughtToFiveIsEmptiedAndTheGameEndsWhenSheHasNone()
         NewGame(4, 0, 1, 1)
         PlayGame(Sub() Click(Forms.ChamiForm.btnAttackLL))
+        ' Once the player has moved, no button takes a second move.
+        Assert.False(Forms.ChamiForm.btnAttackLL.Enabled Or Forms.ChamiForm.btnAttackRL.Enabled)
         Assert.Equal(New Short() {0, 0, 0}, ChamiHand)
         Assert.Same(Forms.ChamiForm.LH0.Image, Forms.ChamiForm.ChamiLH.Image)
         Assert.Equal(2S, Overmode)
