@@ -11,14 +11,14 @@ Friend Module MyMidi
         Dim Dte As New VB6.FixedLengthString(512)
         Dim strComannd As String
         Dim BufferLength As Integer
-        Dim returnLength As Integer
+        Dim hwndCallback As Integer
         Dim Scratch As Integer
         BufferLength = 512
-        returnLength = 0
+        hwndCallback = 0
         strComannd = "Status Midi position"
-        ' The fourth argument is the callback window handle; returnLength is 0 here, so no window
+        ' The fourth argument is the callback window handle; hwndCallback is 0 here, so no window
         ' is notified.
-        Scratch = mciSendString(strComannd, Dte.Value, BufferLength, returnLength)
+        Scratch = mciSendString(strComannd, Dte.Value, BufferLength, hwndCallback)
         ' Val gives 0 when the reply is empty or not numeric.
         GetMidiLocate = Val(Dte.Value)
     End Function
@@ -27,12 +27,12 @@ Friend Module MyMidi
         Dim Dte As New VB6.FixedLengthString(512)
         Dim strComannd As String
         Dim BufferLength As Integer
-        Dim returnLength As Integer
+        Dim hwndCallback As Integer
         Dim Scratch As Integer
         BufferLength = 512
-        returnLength = 0
+        hwndCallback = 0
         strComannd = "Status Midi mode"
-        Scratch = mciSendString(strComannd, Dte.Value, BufferLength, returnLength)
+        Scratch = mciSendString(strComannd, Dte.Value, BufferLength, hwndCallback)
         ' True only when the MCI mode reply starts with P, ignoring case.
         If UCase(Microsoft.VisualBasic.Left(Dte.Value, 1)) = "P" Then
             Return True
@@ -57,49 +57,49 @@ Friend Module MyMidi
         Dim Dte As New VB6.FixedLengthString(1)
         Dim buf As New VB6.FixedLengthString(1024)
         Dim BufferLength As Integer
-        Dim returnLength As Integer
+        Dim hwndCallback As Integer
         BufferLength = 1
-        returnLength = 0
+        hwndCallback = 0
         ' Also called before every open, when nothing may be open yet; the result is not checked.
-        Scratch = mciSendString("close Midi", Dte.Value, BufferLength, returnLength)
+        Scratch = mciSendString("close Midi", Dte.Value, BufferLength, hwndCallback)
         Scratch = mciGetErrorString(Scratch, buf.Value, 1024)
     End Sub
 
     Public Sub PlayMidiPath(ByRef MF As String)
-        Dim myAlias As String
+        Dim quotedPath As String
         Dim Scratch As Integer
         Dim be As New VB6.FixedLengthString(1024)
         Dim Dte As New VB6.FixedLengthString(512)
         If NoMidiMode Then Exit Sub
         Dim BufferLength As Integer
-        Dim returnLength As Integer
+        Dim hwndCallback As Integer
         BufferLength = 512
-        returnLength = 0
-        myAlias = """" + MF + """"
+        hwndCallback = 0
+        quotedPath = """" + MF + """"
         Call Stopmidi()
-        Scratch = mciSendString("open " + myAlias + " type sequencer alias Midi", Dte.Value, BufferLength, returnLength)
+        Scratch = mciSendString("open " + quotedPath + " type sequencer alias Midi", Dte.Value, BufferLength, hwndCallback)
         Scratch = mciGetErrorString(Scratch, be.Value, 1024)
-        Scratch = mciSendString("play Midi", Dte.Value, BufferLength, returnLength)
+        Scratch = mciSendString("play Midi", Dte.Value, BufferLength, hwndCallback)
         Scratch = mciGetErrorString(Scratch, be.Value, 1024)
     End Sub
     Public Sub PlayMidi(ByRef MF As String)
-        Dim myAlias As String
+        Dim quotedPath As String
         Dim Scratch As Integer
         Dim be As New VB6.FixedLengthString(1024)
         Dim Dte As New VB6.FixedLengthString(512)
         If NoMidiMode Then Exit Sub
         Dim BufferLength As Integer
-        Dim returnLength As Integer
+        Dim hwndCallback As Integer
         BufferLength = 512
-        returnLength = 0
+        hwndCallback = 0
         ' The file is looked up in the current folder at call time; the quotes keep paths with
         ' spaces as one argument.
-        myAlias = """" + CurDir() + "\" + MF + """"
+        quotedPath = """" + CurDir() + "\" + MF + """"
         ' Closes any open "Midi" alias first, so the open below can reuse that alias name.
         Call Stopmidi()
-        Scratch = mciSendString("open " + myAlias + " type sequencer alias Midi", Dte.Value, BufferLength, returnLength)
+        Scratch = mciSendString("open " + quotedPath + " type sequencer alias Midi", Dte.Value, BufferLength, hwndCallback)
         Scratch = mciGetErrorString(Scratch, be.Value, 1024)
-        Scratch = mciSendString("play Midi", Dte.Value, BufferLength, returnLength)
+        Scratch = mciSendString("play Midi", Dte.Value, BufferLength, hwndCallback)
         Scratch = mciGetErrorString(Scratch, be.Value, 1024)
     End Sub
         Public Sub StopMidi2()
