@@ -8,7 +8,7 @@ Friend Module MyMidi
         Declare Function mciGetErrorString Lib "winmm" Alias "mciGetErrorStringA" (ByVal dwError As Integer, ByVal lpstrBuffer As String, ByVal wLength As Integer) As Integer
 
     Public Function GetMidiLocate() As Integer
-        Dim Dte As New VB6.FixedLengthString(512)
+        Dim ReturnString As New VB6.FixedLengthString(512)
         Dim strComannd As String
         Dim BufferLength As Integer
         Dim hwndCallback As Integer
@@ -18,13 +18,13 @@ Friend Module MyMidi
         strComannd = "Status Midi position"
         ' The fourth argument is the callback window handle; hwndCallback is 0 here, so no window
         ' is notified.
-        Scratch = mciSendString(strComannd, Dte.Value, BufferLength, hwndCallback)
+        Scratch = mciSendString(strComannd, ReturnString.Value, BufferLength, hwndCallback)
         ' Val gives 0 when the reply is empty or not numeric.
-        GetMidiLocate = Val(Dte.Value)
+        GetMidiLocate = Val(ReturnString.Value)
     End Function
 
     Public Function GetMidiMode()
-        Dim Dte As New VB6.FixedLengthString(512)
+        Dim ReturnString As New VB6.FixedLengthString(512)
         Dim strComannd As String
         Dim BufferLength As Integer
         Dim hwndCallback As Integer
@@ -32,9 +32,9 @@ Friend Module MyMidi
         BufferLength = 512
         hwndCallback = 0
         strComannd = "Status Midi mode"
-        Scratch = mciSendString(strComannd, Dte.Value, BufferLength, hwndCallback)
+        Scratch = mciSendString(strComannd, ReturnString.Value, BufferLength, hwndCallback)
         ' True only when the MCI mode reply starts with P, ignoring case.
-        If UCase(Microsoft.VisualBasic.Left(Dte.Value, 1)) = "P" Then
+        If UCase(Microsoft.VisualBasic.Left(ReturnString.Value, 1)) = "P" Then
             Return True
         Else
             Return False
@@ -54,22 +54,22 @@ Friend Module MyMidi
 
     Public Sub Stopmidi()
         Dim Scratch As Integer
-        Dim Dte As New VB6.FixedLengthString(1)
-        Dim buf As New VB6.FixedLengthString(1024)
+        Dim ReturnString As New VB6.FixedLengthString(1)
+        Dim ErrorText As New VB6.FixedLengthString(1024)
         Dim BufferLength As Integer
         Dim hwndCallback As Integer
         BufferLength = 1
         hwndCallback = 0
         ' Also called before every open, when nothing may be open yet; the result is not checked.
-        Scratch = mciSendString("close Midi", Dte.Value, BufferLength, hwndCallback)
-        Scratch = mciGetErrorString(Scratch, buf.Value, 1024)
+        Scratch = mciSendString("close Midi", ReturnString.Value, BufferLength, hwndCallback)
+        Scratch = mciGetErrorString(Scratch, ErrorText.Value, 1024)
     End Sub
 
     Public Sub PlayMidiPath(ByRef MF As String)
         Dim quotedPath As String
         Dim Scratch As Integer
-        Dim be As New VB6.FixedLengthString(1024)
-        Dim Dte As New VB6.FixedLengthString(512)
+        Dim ErrorText As New VB6.FixedLengthString(1024)
+        Dim ReturnString As New VB6.FixedLengthString(512)
         If NoMidiMode Then Exit Sub
         Dim BufferLength As Integer
         Dim hwndCallback As Integer
@@ -77,16 +77,16 @@ Friend Module MyMidi
         hwndCallback = 0
         quotedPath = """" + MF + """"
         Call Stopmidi()
-        Scratch = mciSendString("open " + quotedPath + " type sequencer alias Midi", Dte.Value, BufferLength, hwndCallback)
-        Scratch = mciGetErrorString(Scratch, be.Value, 1024)
-        Scratch = mciSendString("play Midi", Dte.Value, BufferLength, hwndCallback)
-        Scratch = mciGetErrorString(Scratch, be.Value, 1024)
+        Scratch = mciSendString("open " + quotedPath + " type sequencer alias Midi", ReturnString.Value, BufferLength, hwndCallback)
+        Scratch = mciGetErrorString(Scratch, ErrorText.Value, 1024)
+        Scratch = mciSendString("play Midi", ReturnString.Value, BufferLength, hwndCallback)
+        Scratch = mciGetErrorString(Scratch, ErrorText.Value, 1024)
     End Sub
     Public Sub PlayMidi(ByRef MF As String)
         Dim quotedPath As String
         Dim Scratch As Integer
-        Dim be As New VB6.FixedLengthString(1024)
-        Dim Dte As New VB6.FixedLengthString(512)
+        Dim ErrorText As New VB6.FixedLengthString(1024)
+        Dim ReturnString As New VB6.FixedLengthString(512)
         If NoMidiMode Then Exit Sub
         Dim BufferLength As Integer
         Dim hwndCallback As Integer
@@ -97,10 +97,10 @@ Friend Module MyMidi
         quotedPath = """" + CurDir() + "\" + MF + """"
         ' Closes any open "Midi" alias first, so the open below can reuse that alias name.
         Call Stopmidi()
-        Scratch = mciSendString("open " + quotedPath + " type sequencer alias Midi", Dte.Value, BufferLength, hwndCallback)
-        Scratch = mciGetErrorString(Scratch, be.Value, 1024)
-        Scratch = mciSendString("play Midi", Dte.Value, BufferLength, hwndCallback)
-        Scratch = mciGetErrorString(Scratch, be.Value, 1024)
+        Scratch = mciSendString("open " + quotedPath + " type sequencer alias Midi", ReturnString.Value, BufferLength, hwndCallback)
+        Scratch = mciGetErrorString(Scratch, ErrorText.Value, 1024)
+        Scratch = mciSendString("play Midi", ReturnString.Value, BufferLength, hwndCallback)
+        Scratch = mciGetErrorString(Scratch, ErrorText.Value, 1024)
     End Sub
         Public Sub StopMidi2()
         Stopmidi()
