@@ -9,30 +9,30 @@ Friend Module MyMidi
 
     Public Function GetMidiLocate() As Integer
         Dim ReturnString As New VB6.FixedLengthString(512)
-        Dim strComannd As String
+        Dim strCommand As String
         Dim BufferLength As Integer
         Dim hwndCallback As Integer
         Dim Scratch As Integer
         BufferLength = 512
         hwndCallback = 0
-        strComannd = "Status Midi position"
+        strCommand = "Status Midi position"
         ' The fourth argument is the callback window handle; hwndCallback is 0 here, so no window
         ' is notified.
-        Scratch = mciSendString(strComannd, ReturnString.Value, BufferLength, hwndCallback)
+        Scratch = mciSendString(strCommand, ReturnString.Value, BufferLength, hwndCallback)
         ' Val gives 0 when the reply is empty or not numeric.
         GetMidiLocate = Val(ReturnString.Value)
     End Function
 
     Public Function GetMidiMode()
         Dim ReturnString As New VB6.FixedLengthString(512)
-        Dim strComannd As String
+        Dim strCommand As String
         Dim BufferLength As Integer
         Dim hwndCallback As Integer
         Dim Scratch As Integer
         BufferLength = 512
         hwndCallback = 0
-        strComannd = "Status Midi mode"
-        Scratch = mciSendString(strComannd, ReturnString.Value, BufferLength, hwndCallback)
+        strCommand = "Status Midi mode"
+        Scratch = mciSendString(strCommand, ReturnString.Value, BufferLength, hwndCallback)
         ' True only when the MCI mode reply starts with P, ignoring case.
         If UCase(Microsoft.VisualBasic.Left(ReturnString.Value, 1)) = "P" Then
             Return True
